@@ -1,0 +1,244 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class CommonMatPromo
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.HighDust = New System.Windows.Forms.TextBox()
+        Me.HighMat = New System.Windows.Forms.TextBox()
+        Me.LowMat = New System.Windows.Forms.TextBox()
+        Me.Calculate = New System.Windows.Forms.Button()
+        Me.Needed = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HowDoesItWorkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReportABugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.TotCost = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.LinkLabel2 = New System.Windows.Forms.LinkLabel()
+        Me.LinkLabel3 = New System.Windows.Forms.LinkLabel()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'HighDust
+        '
+        Me.HighDust.Location = New System.Drawing.Point(89, 79)
+        Me.HighDust.Name = "HighDust"
+        Me.HighDust.Size = New System.Drawing.Size(80, 20)
+        Me.HighDust.TabIndex = 13
+        Me.HighDust.Text = "0"
+        '
+        'HighMat
+        '
+        Me.HighMat.Location = New System.Drawing.Point(89, 53)
+        Me.HighMat.Name = "HighMat"
+        Me.HighMat.Size = New System.Drawing.Size(80, 20)
+        Me.HighMat.TabIndex = 12
+        Me.HighMat.Text = "0"
+        '
+        'LowMat
+        '
+        Me.LowMat.Location = New System.Drawing.Point(89, 27)
+        Me.LowMat.Name = "LowMat"
+        Me.LowMat.Size = New System.Drawing.Size(80, 20)
+        Me.LowMat.TabIndex = 11
+        Me.LowMat.Text = "0"
+        '
+        'Calculate
+        '
+        Me.Calculate.Location = New System.Drawing.Point(12, 105)
+        Me.Calculate.Name = "Calculate"
+        Me.Calculate.Size = New System.Drawing.Size(147, 20)
+        Me.Calculate.TabIndex = 10
+        Me.Calculate.Text = "Calculate"
+        Me.Calculate.UseVisualStyleBackColor = True
+        '
+        'Needed
+        '
+        Me.Needed.AutoSize = True
+        Me.Needed.Location = New System.Drawing.Point(86, 128)
+        Me.Needed.Name = "Needed"
+        Me.Needed.Size = New System.Drawing.Size(13, 13)
+        Me.Needed.TabIndex = 9
+        Me.Needed.Text = "0"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Lucida Console", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(7, 162)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(159, 22)
+        Me.Label4.TabIndex = 19
+        Me.Label4.Text = "© Jalmevia" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "© Sample Crew"
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(171, 24)
+        Me.MenuStrip1.TabIndex = 20
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'HelpToolStripMenuItem
+        '
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowDoesItWorkToolStripMenuItem, Me.AboutToolStripMenuItem, Me.ReportABugToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
+        '
+        'HowDoesItWorkToolStripMenuItem
+        '
+        Me.HowDoesItWorkToolStripMenuItem.Name = "HowDoesItWorkToolStripMenuItem"
+        Me.HowDoesItWorkToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.HowDoesItWorkToolStripMenuItem.Size = New System.Drawing.Size(188, 22)
+        Me.HowDoesItWorkToolStripMenuItem.Text = "How Does It Work"
+        '
+        'AboutToolStripMenuItem
+        '
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F2
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(188, 22)
+        Me.AboutToolStripMenuItem.Text = "About"
+        '
+        'ReportABugToolStripMenuItem
+        '
+        Me.ReportABugToolStripMenuItem.Name = "ReportABugToolStripMenuItem"
+        Me.ReportABugToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F6
+        Me.ReportABugToolStripMenuItem.Size = New System.Drawing.Size(188, 22)
+        Me.ReportABugToolStripMenuItem.Text = "Report a bug"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(25, 141)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(58, 13)
+        Me.Label6.TabIndex = 25
+        Me.Label6.Text = "Total Cost:"
+        '
+        'TotCost
+        '
+        Me.TotCost.AutoSize = True
+        Me.TotCost.Location = New System.Drawing.Point(86, 141)
+        Me.TotCost.Name = "TotCost"
+        Me.TotCost.Size = New System.Drawing.Size(13, 13)
+        Me.TotCost.TabIndex = 24
+        Me.TotCost.Text = "0"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(35, 128)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(48, 13)
+        Me.Label5.TabIndex = 23
+        Me.Label5.Text = "Needed:"
+        '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.LinkArea = New System.Windows.Forms.LinkArea(0, 11)
+        Me.LinkLabel1.Location = New System.Drawing.Point(23, 82)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(60, 17)
+        Me.LinkLabel1.TabIndex = 26
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "Crystalline:"
+        Me.LinkLabel1.UseCompatibleTextRendering = True
+        '
+        'LinkLabel2
+        '
+        Me.LinkLabel2.AutoSize = True
+        Me.LinkLabel2.LinkArea = New System.Windows.Forms.LinkArea(0, 10)
+        Me.LinkLabel2.Location = New System.Drawing.Point(0, 30)
+        Me.LinkLabel2.Name = "LinkLabel2"
+        Me.LinkLabel2.Size = New System.Drawing.Size(84, 17)
+        Me.LinkLabel2.TabIndex = 27
+        Me.LinkLabel2.TabStop = True
+        Me.LinkLabel2.Text = "Tier 5 Mat Cost:"
+        Me.LinkLabel2.UseCompatibleTextRendering = True
+        '
+        'LinkLabel3
+        '
+        Me.LinkLabel3.AutoSize = True
+        Me.LinkLabel3.LinkArea = New System.Windows.Forms.LinkArea(0, 10)
+        Me.LinkLabel3.Location = New System.Drawing.Point(0, 56)
+        Me.LinkLabel3.Name = "LinkLabel3"
+        Me.LinkLabel3.Size = New System.Drawing.Size(84, 17)
+        Me.LinkLabel3.TabIndex = 28
+        Me.LinkLabel3.TabStop = True
+        Me.LinkLabel3.Text = "Tier 6 Mat Cost:"
+        Me.LinkLabel3.UseCompatibleTextRendering = True
+        '
+        'CommonMatPromo
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(171, 183)
+        Me.Controls.Add(Me.LinkLabel3)
+        Me.Controls.Add(Me.LinkLabel2)
+        Me.Controls.Add(Me.LinkLabel1)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.TotCost)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.HighDust)
+        Me.Controls.Add(Me.HighMat)
+        Me.Controls.Add(Me.LowMat)
+        Me.Controls.Add(Me.Calculate)
+        Me.Controls.Add(Me.Needed)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.MaximizeBox = False
+        Me.Name = "CommonMatPromo"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Common"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents HighDust As System.Windows.Forms.TextBox
+    Friend WithEvents HighMat As System.Windows.Forms.TextBox
+    Friend WithEvents LowMat As System.Windows.Forms.TextBox
+    Friend WithEvents Calculate As System.Windows.Forms.Button
+    Friend WithEvents Needed As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowDoesItWorkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TotCost As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ReportABugToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
