@@ -314,7 +314,6 @@ Partial Class MainFRM
         '
         'GoAscendedArmorTracker
         '
-        Me.GoAscendedArmorTracker.Enabled = False
         Me.GoAscendedArmorTracker.Location = New System.Drawing.Point(6, 34)
         Me.GoAscendedArmorTracker.Name = "GoAscendedArmorTracker"
         Me.GoAscendedArmorTracker.Size = New System.Drawing.Size(200, 22)
