@@ -5,8 +5,8 @@ Public Class Globcraft
         ' count of 15 and thread price of 48 are fixed, matching the form's labels.
         RecCost.Text = 0 + (Item1Nr.Text * Item1Price.Text + Item2Nr.Text * Item2Price.Text + Item3Nr.Text * Item3Price.Text + SilkNr.Text * SilkPrice.Text + 15 * Tier5Price.Text + ThreadNr.Text * 48)
         TotCost.Text = RecCost.Text * RecX.Text
-        ' A Glob Price of 0 yields Infinity. Total 1000 at price 50 shows 1000 / 50 * 0.85 = 17.
-        Even.Text = TotCost.Text / GlobPrice.Text * 0.85
+        ' A Glob Price of 0 yields Infinity. Total 1000 at price 50 shows 1000 / (50 * 0.85) ≈ 23.53.
+        Even.Text = TotCost.Text / (GlobPrice.Text * 0.85)
     End Sub
 
     Private Sub Globcraft_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

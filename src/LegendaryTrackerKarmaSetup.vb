@@ -82,10 +82,10 @@ Public Class LegendaryTrackerKarmaSetup
         ' the last Calculate are not included.
         LegendaryTracker.CoKarma.Text = TotalBoostedJugs.Text
 
-        Dim Kfilepath As String = Application.StartupPath + "\legendarytracker\KarmaSave.txt"
+        Dim Kfilepath As String = Application.StartupPath + "\data\legendarytracker\KarmaSave.txt"
 
         ' File.Create returns an open stream. It is disposed at once so the StreamWriter below can
-        ' open the file. The legendarytracker folder must already exist.
+        ' open the file. MainFRM_Load creates the data\legendarytracker folder at start.
         If Not (System.IO.File.Exists(Kfilepath)) Then
             System.IO.File.Create(Kfilepath).Dispose()
         End If
@@ -150,7 +150,7 @@ Public Class LegendaryTrackerKarmaSetup
         ' Docks the main tracker 10 pixels to the right of this form, aligned with its top edge.
         LegendaryTracker.Location = New Point(bounds.Right + ("10"), bounds.Top)
 
-        Dim filepath As String = Application.StartupPath + "\legendarytracker\KarmaSave.txt"
+        Dim filepath As String = Application.StartupPath + "\data\legendarytracker\KarmaSave.txt"
 
         If (System.IO.File.Exists(filepath)) Then
 

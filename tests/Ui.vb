@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs test bodies the way the program runs: on a UI thread of their own, with fresh My.Forms
 ''' default instances (they are kept per thread), and answers the message boxes the handlers show.
