@@ -1,5 +1,7 @@
 Public Class KarmaTests
 
+    Private Shared ReadOnly SaveFile As String = Path.Combine(Application.StartupPath, "data", "legendarytracker", "KarmaSave.txt")
+
     Private Shared Function OpenSetup() As GW2Calc.LegendaryTrackerKarmaSetup
         Forms.MainFRM.Show()
         Forms.MainFRM.GoLegendaryTracker.Parent.Show()
@@ -12,7 +14,7 @@ Public Class KarmaTests
     Public Sub BoostedKarmaGoesToTheTrackerAndIsRestored()
         Ui.Run(
             Sub()
-                File.Delete(Path.Combine(Application.StartupPath, "data", "legendarytracker", "KarmaSave.txt"))
+                File.Delete(SaveFile)
                 Dim setup = OpenSetup()
                 setup.NrOfDrops.Text = "2"
                 setup.NrOfJugs.Text = "1"
@@ -25,7 +27,7 @@ Public Class KarmaTests
                 Assert.Equal(8745, CDbl(setup.TotalBoostedJugs.Text), 6)
                 setup.AddToCoKarma.PerformClick()
                 Assert.Equal(setup.TotalBoostedJugs.Text, Forms.LegendaryTracker.CoKarma.Text)
-                Dim saved = File.ReadAllLines(Path.Combine(Application.StartupPath, "data", "legendarytracker", "KarmaSave.txt"))
+                Dim saved = File.ReadAllLines(SaveFile)
                 Assert.Equal({setup.TotalBoostedJugs.Text, "2"}, saved.Take(2))
 
                 setup.Close()
@@ -41,6 +43,7 @@ Public Class KarmaTests
     Public Sub TwoBannersGiveRawKarmaOnly()
         Ui.Run(
             Sub()
+                File.Delete(SaveFile)
                 Dim setup = OpenSetup()
                 setup.NrOfJugs.Text = "2"
                 setup.TotalBoostedJugs.Text = "123"

@@ -41,4 +41,16 @@ Public Class StartTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ClosingAToolWindowShowsTheHiddenMainWindow()
+        Ui.Run(
+            Sub()
+                Forms.MainFRM.Show()
+                Forms.MainFRM.GoCorePromotion.PerformClick()
+                Assert.False(Forms.MainFRM.Visible)
+                Forms.CorePromo.Close()
+                Assert.True(Forms.MainFRM.Visible)
+            End Sub)
+    End Sub
+
 End Class
