@@ -15,8 +15,6 @@ Public Class BugMailForm
                 SmtpMail.EnableSsl = True
                 Dim Cred As New NetworkCredential("report-sender@mail.example", "YOUR_SMTP_PASSWORD")
                 SmtpMail.Credentials = Cred
-                SmtpMail.Port = 587
-                SmtpMail.Host = "smtp.gmail.com"
                 MailMsg = New MailMessage()
                 MailMsg.From = New MailAddress("report-sender@mail.example")
                 MailMsg.To.Add("report-inbox@mail.example")

@@ -7,6 +7,8 @@ Public Class KarmaTests
         Forms.MainFRM.GoLegendaryTracker.Parent.Show()
         Forms.LegendaryTracker.Show()
         Forms.LegendaryTracker.KarmaSetup.PerformClick()
+        ' Shown is raised from the message queue, which the program's message loop pumps.
+        Application.DoEvents()
         Return Forms.LegendaryTrackerKarmaSetup
     End Function
 

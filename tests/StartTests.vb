@@ -7,6 +7,7 @@ Public Class StartTests
                 Dim data As String = Path.Combine(Application.StartupPath, "data")
                 If Directory.Exists(data) Then Directory.Delete(data, True)
                 Forms.MainFRM.Show()
+                Assert.Equal("GW2Calc v1.0.0", Forms.MainFRM.Text)
                 Assert.True(Directory.Exists(Path.Combine(data, "dungeontracker")))
                 Assert.True(Directory.Exists(Path.Combine(data, "ascended", "armor")))
                 Assert.True(Directory.Exists(Path.Combine(data, "legendarytracker", "legendarylists")))

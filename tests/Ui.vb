@@ -33,12 +33,16 @@ Module Ui
         End If
     End Sub
 
+    ''' <summary>What the last Click's message boxes said, also when its handler threw.</summary>
+    Friend LastShown As List(Of String)
+
     ''' <summary>
-    ''' Clicks a button and closes each message box that its handler shows with the given answer;
+    ''' Clicks a button or menu item and closes each message box that its handler shows with the given answer;
     ''' returns the texts of those message boxes.
     ''' </summary>
-    Function Click(ByVal button As Button, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+    Function Click(ByVal target As Object, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim shown As New List(Of String)
+        LastShown = shown
         Using closer As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler closer.Tick,
                 Sub()
@@ -48,7 +52,7 @@ Module Ui
                     Next
                 End Sub
             closer.Start()
-            button.PerformClick()
+            target.PerformClick()
         End Using
         Return shown
     End Function
