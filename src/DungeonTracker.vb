@@ -25,6 +25,10 @@ Public Class DungeonTracker
     ''' </summary>
     Sub LoadFunction()
         CurrentChara.Text = LoadList.SelectedItem
+        ' With nothing selected, Account.txt is read before the path is built.
+        If CurrentChara.Text = "" Then 'something has gone really really wrong here, but try this test
+            CurrentChara.Text = "Account.txt"
+        End If
         Dim path As String = Application.StartupPath + "\data\dungeontracker\" + CurrentChara.Text
         If File.Exists(path) Then
             Using sr As TextReader = New StreamReader(path)
@@ -63,11 +67,6 @@ Public Class DungeonTracker
                 RC5.Checked = sr.ReadLine()
                 FotMLvl.Text = sr.ReadLine()
             End Using
-        End If
-        ' With nothing selected the path points at the folder, so nothing is read. The form then
-        ' switches to the account layout without loading Account.txt.
-        If CurrentChara.Text = "" Then 'something has gone really really wrong here, but try this test
-            CurrentChara.Text = "Account.txt"
         End If
         If AC1.Enabled = False Then
             AC1.Enabled = True
@@ -309,13 +308,13 @@ Public Class DungeonTracker
         If Not LoadList.SelectedItem = "Account.txt" AndAlso NewCharaName.Text = "" Then
             MsgBox("You cannot rename " & LoadList.SelectedItem & " to blank")
         End If
-        CallListDir()
         ' The rename refreshes the list and drops the selection, while CurrentChara keeps the old
         ' name. Saving before reloading recreates the old file, because save creates a missing
-        ' file.
+        ' file. So the check is made before the refresh.
         If Not LoadList.SelectedItem = "Account.txt" AndAlso Not NewCharaName.Text = "" Then
             MsgBox("please load the character you just renamed now")
         End If
+        CallListDir()
         NewCharaName.Text = ""
     End Sub
     Private Sub LoadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadButton.Click

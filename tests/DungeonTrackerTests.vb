@@ -66,6 +66,28 @@ Public Class DungeonTrackerTests
     End Sub
 
     <Fact>
+    Public Sub LoadWithNothingSelectedReadsAccount()
+        Ui.Run(
+            Sub()
+                Dim tracker = OpenTracker()
+                Dim account = Path.Combine(Folder, "Account.txt")
+                Dim record = Enumerable.Repeat("False", 33).Concat({"5"}).ToArray()
+                record(1) = "True"
+                File.WriteAllLines(account, record)
+                Create(tracker, "Taimi")
+                tracker.LoadList.SelectedItem = "Taimi.txt"
+                tracker.LoadButton.PerformClick()
+                Create(tracker, "Eir")
+                tracker.LoadButton.PerformClick()
+                Assert.Equal("Account.txt", tracker.CurrentChara.Text)
+                Assert.True(tracker.AC2.Checked)
+                Assert.Equal("5", tracker.FotMLvl.Text)
+                Ui.Click(tracker.SaveButton)
+                Assert.Equal(record, File.ReadAllLines(account))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FractalLevelNeverGoesBelowZero()
         Ui.Run(
             Sub()
@@ -87,7 +109,7 @@ Public Class DungeonTrackerTests
                 Create(tracker, "Rytlock")
                 tracker.LoadList.SelectedItem = "Rytlock.txt"
                 tracker.NewCharaName.Text = "Logan"
-                Ui.Click(tracker.CharaRename)
+                Assert.Equal({"please load the character you just renamed now"}, Ui.Click(tracker.CharaRename))
                 Assert.False(File.Exists(Path.Combine(Folder, "Rytlock.txt")))
                 Assert.True(File.Exists(Path.Combine(Folder, "Logan.txt")))
 
@@ -97,7 +119,7 @@ Public Class DungeonTrackerTests
 
                 tracker.LoadList.SelectedItem = "Account.txt"
                 tracker.NewCharaName.Text = "Zojja"
-                Assert.Equal("You cannot rename Account.txt", Ui.Click(tracker.CharaRename).First())
+                Assert.Equal({"You cannot rename Account.txt"}, Ui.Click(tracker.CharaRename))
                 tracker.LoadList.SelectedItem = "Account.txt"
                 Assert.Equal({"Cannot Delete Account.txt"}, Ui.Click(tracker.CharaDelete, DialogResult.Yes))
                 Assert.Equal({"Account.txt"}, Directory.GetFiles(Folder).Select(Function(f) Path.GetFileName(f)))
