@@ -10,7 +10,8 @@ npm install --prefix "$root/stubs" --no-audit --no-fund --silent
 mkdir -p "$run"
 cp -r "$root/src/bin/Debug/net48/." "$run/"
 if [ ! -f "$run/cert.pem" ]; then
-  openssl req -x509 -newkey rsa:2048 -nodes -days 365 -subj /CN=localhost \
+  # cert-sync files a certificate under its subject, so each checkout's gets an O= of its own.
+  openssl req -x509 -newkey rsa:2048 -nodes -days 365 -subj "/O=GW2Calc try $(openssl rand -hex 8)/CN=localhost" \
     -addext subjectAltName=DNS:localhost -keyout "$run/key.pem" -out "$run/cert.pem" 2> /dev/null
   cert-sync --user "$run/cert.pem" > /dev/null
 fi
