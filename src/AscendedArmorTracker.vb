@@ -56,7 +56,10 @@ Public Class AscendedArmorTracker
         ' Parsed as (NewName.Text = "") = False, meaning the name is not blank.
         If NewName.Text = "" = False Then
             ' Append mode is False, so creating a profile with an existing name overwrites that
-            ' profile silently.
+            ' profile, once the user agrees.
+            If File.Exists(Application.StartupPath & "\data\ascended\armor\" & NewName.Text & ".txt") AndAlso MsgBox(NewName.Text & ".txt already exists. Are you sure you want to overwrite it?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "WARNING") = MsgBoxResult.No Then
+                Exit Sub
+            End If
             Dim create As New StreamWriter(Application.StartupPath & "\data\ascended\armor\" & NewName.Text & ".txt", False)
             create.WriteLine(ArmorClass.Text)
             create.WriteLine(ArmorStat.Text)
@@ -82,8 +85,14 @@ Public Class AscendedArmorTracker
     Private Sub RenameButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameButton.Click
         If NewName.Text = "" = False Then
             ' RenameFile takes only the new file name, not a path. ".txt" is added so the file
-            ' stays visible to the "*.txt" listing.
-            My.Computer.FileSystem.RenameFile(Application.StartupPath & "\data\ascended\armor\" & LoadList.SelectedItem, NewName.Text & ".txt")
+            ' stays visible to the "*.txt" listing. It fails with nothing selected or with a name
+            ' that is already taken.
+            Try
+                My.Computer.FileSystem.RenameFile(Application.StartupPath & "\data\ascended\armor\" & LoadList.SelectedItem, NewName.Text & ".txt")
+            Catch ex As Exception
+                MsgBox("Could not rename: " & ex.Message)
+                Exit Sub
+            End Try
         End If
         If NewName.Text = "" Then
             MsgBox("You cannot rename " & LoadList.SelectedItem & " to blank")

@@ -10,19 +10,17 @@ Public Class BugMailForm
             ' Catch swallows failures, so the button is always re-enabled below.
             SendReport.Enabled = False
             Try
-                Dim SmtpMail As New SmtpClient
-                Dim MailMsg As New MailMessage
-                SmtpMail.EnableSsl = True
-                Dim Cred As New NetworkCredential("report-sender@mail.example", "YOUR_SMTP_PASSWORD")
-                SmtpMail.Credentials = Cred
-                MailMsg = New MailMessage()
-                MailMsg.From = New MailAddress("report-sender@mail.example")
-                MailMsg.To.Add("report-inbox@mail.example")
-                MailMsg.Subject = "Bugreport"
-                ' The reply box is sent as typed, so an untouched box sends its "(Optional)" hint
-                ' text.
-                MailMsg.Body = "Area: " & ChooseArea.Text & vbCrLf & "Reply: " & ReplyEmail.Text & vbCrLf & vbCrLf & "__________" & vbCrLf & BugBox.Text & vbCrLf & "__________" & vbCrLf & vbCrLf & "User Version: " & Application.ProductVersion
-                SmtpMail.Send(MailMsg)
+                ' The login, like the host and port, is read from App.config's mailSettings.
+                Using SmtpMail As New SmtpClient, MailMsg As New MailMessage
+                    SmtpMail.EnableSsl = True
+                    MailMsg.From = New MailAddress("report-sender@mail.example")
+                    MailMsg.To.Add("report-inbox@mail.example")
+                    MailMsg.Subject = "Bugreport"
+                    ' The reply box is sent as typed, so an untouched box sends its "(Optional)" hint
+                    ' text.
+                    MailMsg.Body = "Area: " & ChooseArea.Text & vbCrLf & "Reply: " & ReplyEmail.Text & vbCrLf & vbCrLf & "__________" & vbCrLf & BugBox.Text & vbCrLf & "__________" & vbCrLf & vbCrLf & "User Version: " & Application.ProductVersion
+                    SmtpMail.Send(MailMsg)
+                End Using
                 MsgBox("Report sent")
             Catch ex As System.Exception
                 MsgBox(ex.ToString)

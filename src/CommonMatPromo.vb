@@ -2,11 +2,15 @@ Public Class CommonMatPromo
 
     Private Sub Calculate_Click(sender As Object, e As EventArgs) Handles Calculate.Click
         ' Text is converted to Double at run time, so non-numeric input throws
-        ' InvalidCastException. A HighMat of 0 gives Infinity or NaN rather than an error.
-        ' Example: 1, 10 and 2 give 270 / 8.5 ≈ 31.76.
-        Needed.Text = (0 + LowMat.Text * 250 + HighMat.Text + HighDust.Text * 5) / (HighMat.Text * 0.85)
-        ' Must stay the same sum as the numerator above. Example: 1*250 + 10 + 2*5 = 270.
-        TotCost.Text = 0 + LowMat.Text * 250 + HighMat.Text + HighDust.Text * 5
+        ' InvalidCastException, shown as a message. A HighMat of 0 gives Infinity or NaN rather
+        ' than an error. Example: 1, 10 and 2 give 270 / 8.5 ≈ 31.76.
+        Try
+            Needed.Text = (0 + LowMat.Text * 250 + HighMat.Text + HighDust.Text * 5) / (HighMat.Text * 0.85)
+            ' Must stay the same sum as the numerator above. Example: 1*250 + 10 + 2*5 = 270.
+            TotCost.Text = 0 + LowMat.Text * 250 + HighMat.Text + HighDust.Text * 5
+        Catch ex As InvalidCastException
+            MsgBox("Every box must hold a number")
+        End Try
     End Sub
 
     ''' <summary>

@@ -9,11 +9,16 @@ Public Class CorePromo
     Private Sub Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculate.Click
 
         ' Each Text is converted to a number, so text that is not numeric throws
-        ' InvalidCastException. Example: core 100 and dust 300 give 100*2 + 300 + 2560 = 3060.
-        TotCost.Text = 0 + (CorePrice.Text * 2) + CrystallineDustPrice.Text + 2560
-        ' Keeps 85% of the sale after the market fee, then subtracts the same cost as the line
-        ' above. Keep both in step. Example: lodestone 5000 gives 4250 - 3060 = 1190.
-        Earnings.Text = 0 + (LodestonePrice.Text * 0.85) - ((CorePrice.Text * 2) + CrystallineDustPrice.Text + 2560)
+        ' InvalidCastException, shown as a message. Example: core 100 and dust 300 give
+        ' 100*2 + 300 + 2560 = 3060.
+        Try
+            TotCost.Text = 0 + (CorePrice.Text * 2) + CrystallineDustPrice.Text + 2560
+            ' Keeps 85% of the sale after the market fee, then subtracts the same cost as the line
+            ' above. Keep both in step. Example: lodestone 5000 gives 4250 - 3060 = 1190.
+            Earnings.Text = 0 + (LodestonePrice.Text * 0.85) - ((CorePrice.Text * 2) + CrystallineDustPrice.Text + 2560)
+        Catch ex As InvalidCastException
+            MsgBox("Every box must hold a number")
+        End Try
 
     End Sub
 

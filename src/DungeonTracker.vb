@@ -236,7 +236,10 @@ Public Class DungeonTracker
     Private Sub NewCharaCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewCharaCreate.Click
         If NewCharaName.Text <> "" Then
             ' The typed name is used as the file name as it stands. Because append is False, an
-            ' existing file with that name is reset to the defaults.
+            ' existing file with that name is reset to the defaults, so the user is asked first.
+            If File.Exists(Application.StartupPath + "\data\dungeontracker\" + NewCharaName.Text + ".txt") AndAlso MsgBox(NewCharaName.Text & ".txt already exists. Are you sure you want to reset it?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "WARNING") = MsgBoxResult.No Then
+                Exit Sub
+            End If
             Dim FileCreate As New StreamWriter(Application.StartupPath + "\data\dungeontracker\" + NewCharaName.Text + ".txt", False)
             FileCreate.WriteLine("False")
             FileCreate.WriteLine("False")
@@ -299,7 +302,13 @@ Public Class DungeonTracker
     Private Sub CharaRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CharaRename.Click
         If Not LoadList.SelectedItem = "Account.txt" Then
             If NewCharaName.Text <> "" Then
-                My.Computer.FileSystem.RenameFile(Application.StartupPath + "\data\dungeontracker\" & LoadList.SelectedItem, NewCharaName.Text + ".txt")
+                ' Fails with nothing selected or with a name that is already taken.
+                Try
+                    My.Computer.FileSystem.RenameFile(Application.StartupPath + "\data\dungeontracker\" & LoadList.SelectedItem, NewCharaName.Text + ".txt")
+                Catch ex As Exception
+                    MsgBox("Could not rename: " & ex.Message)
+                    Exit Sub
+                End Try
             End If
         End If
         If LoadList.SelectedItem = "Account.txt" Then

@@ -3,11 +3,15 @@ Public Class FineMatPromoFRM
 
 
         ' Needed = (Tier5*50 + Tier6 + Crystalline*5) / (Tier6*0.85); e.g. 1, 10, 2 give 70 / 8.5
-        ' ≈ 8.24. Text that is not a number throws; a zero Tier 6 price gives Infinity, or NaN
-        ' with the default zeros.
-        Needed.Text = ((((0 + Tier5Mat.Text * 50) + Tier6Mat.Text) + (Crystalline.Text * 5)) / (Tier6Mat.Text * 0.85))
-        ' Same sum as the numerator above; keep both formulas in step.
-        TotCost.Text = (0 + Tier5Mat.Text * 50) + Tier6Mat.Text + (Crystalline.Text * 5)
+        ' ≈ 8.24. Text that is not a number throws, shown as a message; a zero Tier 6 price gives
+        ' Infinity, or NaN with the default zeros.
+        Try
+            Needed.Text = ((((0 + Tier5Mat.Text * 50) + Tier6Mat.Text) + (Crystalline.Text * 5)) / (Tier6Mat.Text * 0.85))
+            ' Same sum as the numerator above; keep both formulas in step.
+            TotCost.Text = (0 + Tier5Mat.Text * 50) + Tier6Mat.Text + (Crystalline.Text * 5)
+        Catch ex As InvalidCastException
+            MsgBox("Every box must hold a number")
+        End Try
     End Sub
 
     Private Sub RareMatPromoFRM_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

@@ -6,10 +6,10 @@ Public Class HowToOrbTransmogrifying
     ''' </summary>
     Public Function getimage(url As String) As Image
         Using wc As New System.Net.WebClient()
-            Using ms As New MemoryStream(wc.DownloadData(url))
+            Using ms As New MemoryStream(wc.DownloadData(url)), read As Image = Image.FromStream(ms)
                 ' Clone keeps the image usable after the Using blocks dispose the stream it was
-                ' read from.
-                Return CType(Image.FromStream(ms).Clone(), Image)
+                ' read from and the image read from it.
+                Return CType(read.Clone(), Image)
             End Using
         End Using
     End Function

@@ -8,9 +8,13 @@ Public Class LegendaryTrackerKarmaSetup
     Private Sub CalculateKarma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateKarma.Click
 
         ' CDbl throws on an empty string, so blanks are turned into "0" first. Any other
-        ' non-numeric text still makes the calculation throw.
+        ' non-numeric text still makes the calculation throw, shown as a message.
         FixBlankFields()
-        CalculateKarmaFunction()
+        Try
+            CalculateKarmaFunction()
+        Catch ex As InvalidCastException
+            MsgBox("Every box must hold a number")
+        End Try
 
     End Sub
     Sub FixBlankFields()

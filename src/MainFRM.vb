@@ -70,7 +70,7 @@ Public Class MainFRM
             Globcraft.TopMost = False
         End If
 
-        If MainSettingsFrm.TransparencyTrackerLabel.Text < "0,5" Then
+        If MainSettingsFrm.TransparencyTrackerLabel.Text < 0.5 Then
             MainSettingsFrm.TransparencyTrackerLabel.Text = "1"
         End If
         MainSettingsFrm.Opacity = MainSettingsFrm.TransparencyTrackerLabel.Text
@@ -312,7 +312,14 @@ Public Class MainFRM
     Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         Dim wc = New System.Net.WebClient
 
-        Dim content As String = wc.DownloadString("http://updates.example/gw2calcupdatefolder/version.txt")
+        ' Both addresses use HTTPS, so the version and the update cannot be changed on the way.
+        Dim content As String
+        Try
+            content = wc.DownloadString("https://updates.example/gw2calcupdatefolder/version.txt")
+        Catch ex As WebException
+            MsgBox("Could not check for updates: " & ex.Message)
+            Exit Sub
+        End Try
         NewVer.Text = content
         If NewVer.Text = Application.ProductVersion Then
             MsgBox("You have the latest version!")
@@ -320,7 +327,7 @@ Public Class MainFRM
 
         Else
             MsgBox("GW2Calc version " & NewVer.Text & " is available! Redirecting..")
-            Process.Start("http://updates.example/gw2calcupdatefolder/update.exe")
+            Process.Start("https://updates.example/gw2calcupdatefolder/update.exe")
             Application.Exit()
         End If
     End Sub

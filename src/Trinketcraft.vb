@@ -31,12 +31,16 @@ Public Class Trinketcraft
 
     Private Sub Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculate.Click
         ' Text is converted to Double implicitly, so non-numeric or empty input throws
-        ' InvalidCastException. Five orbs and five globs: orb 10, glob 20 and 28 ore at 2 give
-        ' 50+100+56 = 206.
-        TotCost.Text = OrbPrice.Text * 5 + GlobPrice.Text * 5 + OrePrice.Text * OreNr.Text
-        ' Reads TotCost back, so it must run after the line above. A sell value of 1000 gives 850
-        ' - 206 = 644.
-        Profit.Text = ItemSellValue.Text * 0.85 - TotCost.Text
+        ' InvalidCastException, shown as a message. Five orbs and five globs: orb 10, glob 20 and
+        ' 28 ore at 2 give 50+100+56 = 206.
+        Try
+            TotCost.Text = OrbPrice.Text * 5 + GlobPrice.Text * 5 + OrePrice.Text * OreNr.Text
+            ' Reads TotCost back, so it must run after the line above. A sell value of 1000 gives 850
+            ' - 206 = 644.
+            Profit.Text = ItemSellValue.Text * 0.85 - TotCost.Text
+        Catch ex As InvalidCastException
+            MsgBox("Every box must hold a number")
+        End Try
     End Sub
 
     Private Sub ReportABugToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportABugToolStripMenuItem.Click

@@ -1,6 +1,7 @@
 // Stand-in for the bug-report mail server: an SMTP server on 127.0.0.1 (npm package smtp-server)
-// that offers STARTTLS with the given certificate and accepts any login. Each mail is written to a
-// file in OUTDIR and its path printed. Usage: node mail.js PORT KEY.pem CERT.pem OUTDIR
+// that offers STARTTLS with the given certificate and accepts any login, printing its user. Each
+// mail is written to a file in OUTDIR and its path printed.
+// Usage: node mail.js PORT KEY.pem CERT.pem OUTDIR
 const fs = require('fs');
 const path = require('path');
 const { SMTPServer } = require('smtp-server');
@@ -16,6 +17,7 @@ new SMTPServer({
   minVersion: 'TLSv1',
   ciphers: 'DEFAULT@SECLEVEL=0',
   onAuth(auth, session, callback) {
+    console.log(`login: ${auth.username}`);
     callback(null, { user: auth.username });
   },
   onData(stream, session, callback) {

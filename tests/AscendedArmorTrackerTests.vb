@@ -31,14 +31,35 @@ Public Class AscendedArmorTrackerTests
                 Assert.Equal({"Logan.txt was saved!"}, Ui.Click(tracker.SaveButton))
                 Assert.Equal("Light", File.ReadAllLines(Path.Combine(Folder, "Logan.txt"))(0))
 
-                tracker.LoadList.SelectedItem = "Logan.txt"
+                tracker.ArmorClass.Text = "Medium"
+                tracker.NewName.Text = "Logan"
+                Assert.Equal({"Logan.txt already exists. Are you sure you want to overwrite it?"}, Ui.Click(tracker.CreateButton, DialogResult.No))
+                Assert.Equal("Light", File.ReadAllLines(Path.Combine(Folder, "Logan.txt"))(0))
+
+                tracker.LoadList.SelectedItem = Nothing
                 tracker.NewName.Text = "Rytlock"
+                Assert.StartsWith("Could not rename", Ui.Click(tracker.RenameButton).Single())
+                tracker.LoadList.SelectedItem = "Logan.txt"
                 Ui.Click(tracker.RenameButton)
                 Assert.Equal({"Rytlock.txt"}, tracker.LoadList.Items.Cast(Of String)())
 
                 tracker.LoadList.SelectedItem = "Rytlock.txt"
                 Ui.Click(tracker.DeleteButton, DialogResult.Yes)
                 Assert.Empty(Directory.GetFiles(Folder))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PickerDeletesAPartFetchedPictureInsteadOfFailing()
+        Ui.Run(
+            Sub()
+                Dim pictures = Path.Combine(Application.StartupPath, "data", "AscendedTracker")
+                Directory.CreateDirectory(pictures)
+                For Each name In {"LightArmor.jpg", "MediumArmor.jpg", "HeavyArmor.jpg"}
+                    File.WriteAllBytes(Path.Combine(pictures, name), {&HFF, &HD8, &HFF, &HE0})
+                Next
+                Assert.StartsWith("Could not show the armor pictures", Ui.Click(New Action(Sub() Forms.AscendedArmorTrackerPicker.Show())).Single())
+                Assert.Empty(Directory.GetFiles(pictures))
             End Sub)
     End Sub
 

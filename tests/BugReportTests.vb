@@ -34,6 +34,7 @@ Public Class BugReportTests
                         form.ReplyEmail.Text = "me@mail.example"
                         form.BugBox.Text = "Even is wrong"
                         Assert.Equal({"Report sent"}, Ui.Click(form.SendReport))
+                        Assert.Equal("login: tester@mail.example", server.StandardOutput.ReadLine())
                         Dim mail As String = File.ReadAllText(server.StandardOutput.ReadLine().Substring("mail: ".Length))
                         Assert.Contains("Area: Globcraft", mail)
                         Assert.Contains("Reply: me@mail.example", mail)

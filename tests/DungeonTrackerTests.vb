@@ -62,6 +62,13 @@ Public Class DungeonTrackerTests
                 tracker.LoadButton.PerformClick()
                 Assert.True(tracker.AC2.Checked)
                 Assert.Equal("2", tracker.FotMLvl.Text)
+
+                ' Creating a record that exists resets it only when the user agrees.
+                tracker.NewCharaName.Text = "Account"
+                Assert.Equal({"Account.txt already exists. Are you sure you want to reset it?"}, Ui.Click(tracker.NewCharaCreate, DialogResult.No))
+                Assert.Equal(lines, File.ReadAllLines(Path.Combine(Folder, "Account.txt")))
+                Ui.Click(tracker.NewCharaCreate, DialogResult.Yes)
+                Assert.Equal(Enumerable.Repeat("False", 33).Concat({"0"}), File.ReadAllLines(Path.Combine(Folder, "Account.txt")))
             End Sub)
     End Sub
 
@@ -112,6 +119,15 @@ Public Class DungeonTrackerTests
                 Assert.Equal({"please load the character you just renamed now"}, Ui.Click(tracker.CharaRename))
                 Assert.False(File.Exists(Path.Combine(Folder, "Rytlock.txt")))
                 Assert.True(File.Exists(Path.Combine(Folder, "Logan.txt")))
+
+                Create(tracker, "Zojja")
+                tracker.LoadList.SelectedItem = "Zojja.txt"
+                tracker.NewCharaName.Text = "Logan"
+                Assert.StartsWith("Could not rename", Ui.Click(tracker.CharaRename).Single())
+                tracker.LoadList.SelectedItem = Nothing
+                Assert.StartsWith("Could not rename", Ui.Click(tracker.CharaRename).Single())
+                Assert.True(File.Exists(Path.Combine(Folder, "Zojja.txt")))
+                File.Delete(Path.Combine(Folder, "Zojja.txt"))
 
                 tracker.LoadList.SelectedItem = "Logan.txt"
                 Ui.Click(tracker.CharaDelete, DialogResult.Yes)

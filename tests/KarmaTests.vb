@@ -27,6 +27,9 @@ Public Class KarmaTests
                 ' Booster and guild buff add up: 2 * 400 + 4500 = 5300 raw, times 1.65.
                 Assert.Equal("5300", setup.TotalRawJugs.Text)
                 Assert.Equal(8745, CDbl(setup.TotalBoostedJugs.Text), 6)
+                setup.NrOfJugs.Text = "one"
+                Assert.Equal({"Every box must hold a number"}, Ui.Click(setup.CalculateKarma))
+                setup.NrOfJugs.Text = "1"
                 setup.AddToCoKarma.PerformClick()
                 Assert.Equal(setup.TotalBoostedJugs.Text, Forms.LegendaryTracker.CoKarma.Text)
                 Dim saved = File.ReadAllLines(SaveFile)

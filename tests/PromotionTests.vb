@@ -17,6 +17,8 @@ Public Class PromotionTests
                 Assert.Equal("213", form.RecCost.Text)
                 Assert.Equal("2130", form.TotCost.Text)
                 Assert.Equal(2130 / (50 * 0.85), CDbl(form.Even.Text), 6)
+                form.GlobPrice.Text = "fifty"
+                Assert.Equal({"Every box must hold a number"}, Ui.Click(form.Calculate))
             End Sub)
     End Sub
 
@@ -30,6 +32,8 @@ Public Class PromotionTests
                 form.Calculate.PerformClick()
                 Assert.Equal("70", form.TotCost.Text)
                 Assert.Equal(70 / 8.5, CDbl(form.Needed.Text), 6)
+                form.Tier6Mat.Text = ""
+                Assert.Equal({"Every box must hold a number"}, Ui.Click(form.Calculate))
                 form.HowDoesIWorkToolStripMenuItem.PerformClick()
                 Assert.True(Forms.HowToFineMatPromo.Visible)
             End Sub)
@@ -45,6 +49,8 @@ Public Class PromotionTests
                 form.Calculate.PerformClick()
                 Assert.Equal("270", form.TotCost.Text)
                 Assert.Equal(270 / 8.5, CDbl(form.Needed.Text), 6)
+                form.HighDust.Text = "2g"
+                Assert.Equal({"Every box must hold a number"}, Ui.Click(form.Calculate))
                 form.HowDoesItWorkToolStripMenuItem.PerformClick()
                 Assert.True(Forms.HowToCommonMatPromo.Visible)
             End Sub)
@@ -60,6 +66,8 @@ Public Class PromotionTests
                 form.Calculate.PerformClick()
                 Assert.Equal("3060", form.TotCost.Text)
                 Assert.Equal("1190", form.Earnings.Text)
+                form.CorePrice.Text = ""
+                Assert.Equal({"Every box must hold a number"}, Ui.Click(form.Calculate))
                 form.HowDoesItWorkToolStripMenuItem.PerformClick()
                 Assert.True(Forms.HowToCorePromo.Visible)
             End Sub)
@@ -78,6 +86,8 @@ Public Class PromotionTests
                 form.Calculate.PerformClick()
                 Assert.Equal("210", form.TotCost.Text)
                 Assert.Equal("640", form.Profit.Text)
+                form.OreNr.Text = ""
+                Assert.Equal({"Every box must hold a number"}, Ui.Click(form.Calculate))
             End Sub)
     End Sub
 
@@ -91,6 +101,8 @@ Public Class PromotionTests
                 form.Calculate.PerformClick()
                 Assert.Equal("35", form.TotCost.Text)
                 Assert.Equal("50", form.Profit.Text)
+                form.IncDustPrice.Text = "3 silver"
+                Assert.Equal({"Every box must hold a number"}, Ui.Click(form.Calculate))
             End Sub)
     End Sub
 

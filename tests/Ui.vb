@@ -37,8 +37,8 @@ Module Ui
     Friend LastShown As List(Of String)
 
     ''' <summary>
-    ''' Clicks a button or menu item and closes each message box that its handler shows with the given answer;
-    ''' returns the texts of those message boxes.
+    ''' Clicks a button or menu item (or runs an action) and closes each message box that its handler shows
+    ''' with the given answer; returns the texts of those message boxes.
     ''' </summary>
     Function Click(ByVal target As Object, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim shown As New List(Of String)
@@ -52,7 +52,7 @@ Module Ui
                     Next
                 End Sub
             closer.Start()
-            target.PerformClick()
+            If TypeOf target Is Action Then CType(target, Action)() Else target.PerformClick()
         End Using
         Return shown
     End Function
