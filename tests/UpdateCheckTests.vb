@@ -1,5 +1,13 @@
 Public Class UpdateCheckTests
 
+    ''' <summary>Reads one request's line and headers; returns its target.</summary>
+    Private Shared Function ReadTarget(ByVal reader As TextReader) As String
+        Dim target = reader.ReadLine().Split(" "c)(1)
+        Do While reader.ReadLine() <> ""
+        Loop
+        Return target
+    End Function
+
     ''' <summary>
     ''' Answers one proxied HTTPS GET (CONNECT, then TLS with a certificate made here) with the given
     ''' version, as the update server would, and returns the host and path asked for.
@@ -17,17 +25,12 @@ Public Class UpdateCheckTests
         Dim serve As New Thread(
             Sub()
                 Using client = listener.AcceptTcpClient(), stream = client.GetStream(), reader As New StreamReader(stream)
-                    asked = reader.ReadLine().Split(" "c)(1)
-                    Do While reader.ReadLine() <> ""
-                    Loop
+                    asked = ReadTarget(reader)
                     Dim established = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 Connection established" & vbCrLf & vbCrLf)
                     stream.Write(established, 0, established.Length)
                     Using tls As New Net.Security.SslStream(stream)
                         tls.AuthenticateAsServer(certificate)
-                        Dim inner As New StreamReader(tls)
-                        asked &= inner.ReadLine().Split(" "c)(1)
-                        Do While inner.ReadLine() <> ""
-                        Loop
+                        asked &= ReadTarget(New StreamReader(tls))
                         Dim answer = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Length: " & version.Length & vbCrLf & vbCrLf & version)
                         tls.Write(answer, 0, answer.Length)
                     End Using
