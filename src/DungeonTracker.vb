@@ -398,17 +398,26 @@ Public Class DungeonTracker
         LoadFunction()
     End Sub
     Private Sub FractalMinus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FractalMinus.Click
-        ' The text is converted to a number before subtracting, so it must hold a numeric string.
+        ' The text is converted to a number before subtracting; text that is not numeric throws
+        ' InvalidCastException, shown as a message.
         ' For example "3" becomes 2, and "0" becomes -1, which the check below resets to "0".
-        FotMLvl.Text = FotMLvl.Text - 1
+        Try
+            FotMLvl.Text = FotMLvl.Text - 1
+        Catch ex As InvalidCastException
+            MsgBox("The fractal level must be a number")
+        End Try
         If FotMLvl.Text < "0" Then
             FotMLvl.Text = "0"
         End If
     End Sub
     Private Sub FractalPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FractalPlus.Click
         ' With a string and a number, + adds numerically rather than joining them, so "5" becomes
-        ' 6 and not "51".
-        FotMLvl.Text = FotMLvl.Text + 1
+        ' 6 and not "51". Text that is not numeric throws InvalidCastException, shown as a message.
+        Try
+            FotMLvl.Text = FotMLvl.Text + 1
+        Catch ex As InvalidCastException
+            MsgBox("The fractal level must be a number")
+        End Try
     End Sub
     Private Sub FotMLvl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FotMLvl.TextChanged
         ' Setting the text here raises TextChanged again. "0" is not less than "0", so the second

@@ -105,6 +105,12 @@ Public Class DungeonTrackerTests
                 Assert.Equal("0", tracker.FotMLvl.Text)
                 tracker.FotMLvl.Text = "-3"
                 Assert.Equal("0", tracker.FotMLvl.Text)
+
+                ' A level typed with letters is reported and kept, not a crash.
+                tracker.FotMLvl.Text = "1o"
+                Assert.Equal({"The fractal level must be a number"}, Ui.Click(tracker.FractalPlus))
+                Assert.Equal({"The fractal level must be a number"}, Ui.Click(tracker.FractalMinus))
+                Assert.Equal("1o", tracker.FotMLvl.Text)
             End Sub)
     End Sub
 
