@@ -9,6 +9,7 @@ const path = require('path');
 
 const root = path.join(__dirname, 'web');
 const [port, key, cert] = process.argv.slice(2);
+const tlsOptions = { isServer: true, key: fs.readFileSync(key), cert: fs.readFileSync(cert) };
 
 const server = http.createServer((req, res) => {
   const url = new URL(req.url, `${req.socket.encrypted ? 'https' : 'http'}://${req.headers.host}`);
@@ -21,6 +22,6 @@ const server = http.createServer((req, res) => {
 });
 server.on('connect', (req, socket) => {
   socket.write('HTTP/1.1 200 Connection established\r\n\r\n');
-  server.emit('connection', new tls.TLSSocket(socket, { isServer: true, key: fs.readFileSync(key), cert: fs.readFileSync(cert) }));
+  server.emit('connection', new tls.TLSSocket(socket, tlsOptions));
 });
 server.listen(Number(port), '127.0.0.1');
