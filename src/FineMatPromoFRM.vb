@@ -14,7 +14,7 @@ Public Class FineMatPromoFRM
         End Try
     End Sub
 
-    Private Sub RareMatPromoFRM_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FineMatPromoFRM_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
         ' Closing this form brings the main form back.
         MainFRM.Show()

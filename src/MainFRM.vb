@@ -346,7 +346,7 @@ Public Class MainFRM
         HowToOrbTransmogrifying.Show()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoDungeonTracker.Click
+    Private Sub GoDungeonTracker_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoDungeonTracker.Click
         DungeonTracker.Show()
         Call Hidemainfunction()
     End Sub

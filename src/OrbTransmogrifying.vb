@@ -18,7 +18,7 @@ Public Class OrbTransmogrifying
         End Try
     End Sub
 
-    Private Sub orbtrance_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub OrbTransmogrifying_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         MainFRM.Show()
     End Sub
 
