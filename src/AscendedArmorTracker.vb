@@ -13,10 +13,10 @@ Public Class AscendedArmorTracker
         Dim di As New IO.DirectoryInfo(directory)
         ' Only file names are added, without the folder. Every handler rebuilds the full path by
         ' prefixing the same data folder.
-        Dim diar1 As IO.FileInfo() = di.GetFiles(fileType)
-        Dim dra As IO.FileInfo
-        For Each dra In diar1
-            LoadList.Items.Add(dra.Name)
+        Dim files As IO.FileInfo() = di.GetFiles(fileType)
+        Dim fileInfo As IO.FileInfo
+        For Each fileInfo In files
+            LoadList.Items.Add(fileInfo.Name)
         Next
     End Sub
     Public Sub CallListDir()
