@@ -152,7 +152,7 @@ Public Class LegendaryTrackerKarmaSetup
         Dim bounds As Rectangle = Me.Bounds()
 
         ' Docks the main tracker 10 pixels to the right of this form, aligned with its top edge.
-        LegendaryTracker.Location = New Point(bounds.Right + ("10"), bounds.Top)
+        LegendaryTracker.Location = New Point(bounds.Right + 10, bounds.Top)
 
         Dim filepath As String = Application.StartupPath + "\data\legendarytracker\KarmaSave.txt"
 
