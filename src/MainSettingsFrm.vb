@@ -77,7 +77,7 @@ Public Class MainSettingsFrm
         TransparencyTrackerLabel.Text = CStr(TransparencyTracker.Value / 100)
     End Sub
 
-    Private Sub CloseBtn_Click(sender As Object, e As EventArgs) Handles CloseBtn.Click, CloseBtn.Click
+    Private Sub CloseBtn_Click(sender As Object, e As EventArgs) Handles CloseBtn.Click
 
         ' Hiding keeps this instance, so Load, and the file read, runs only on first show.
         Me.Hide()
