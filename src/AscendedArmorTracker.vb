@@ -57,10 +57,11 @@ Public Class AscendedArmorTracker
         If NewName.Text = "" = False Then
             ' Append mode is False, so creating a profile with an existing name overwrites that
             ' profile, once the user agrees.
-            If File.Exists(Application.StartupPath & "\data\ascended\armor\" & NewName.Text & ".txt") AndAlso MsgBox(NewName.Text & ".txt already exists. Are you sure you want to overwrite it?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "WARNING") = MsgBoxResult.No Then
+            Dim newFilePath As String = Application.StartupPath & "\data\ascended\armor\" & NewName.Text & ".txt"
+            If File.Exists(newFilePath) AndAlso MsgBox(NewName.Text & ".txt already exists. Are you sure you want to overwrite it?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "WARNING") = MsgBoxResult.No Then
                 Exit Sub
             End If
-            Dim create As New StreamWriter(Application.StartupPath & "\data\ascended\armor\" & NewName.Text & ".txt", False)
+            Dim create As New StreamWriter(newFilePath, False)
             create.WriteLine(ArmorClass.Text)
             create.WriteLine(ArmorStat.Text)
             create.Close()

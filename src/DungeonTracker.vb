@@ -237,10 +237,11 @@ Public Class DungeonTracker
         If NewCharaName.Text <> "" Then
             ' The typed name is used as the file name as it stands. Because append is False, an
             ' existing file with that name is reset to the defaults, so the user is asked first.
-            If File.Exists(Application.StartupPath + "\data\dungeontracker\" + NewCharaName.Text + ".txt") AndAlso MsgBox(NewCharaName.Text & ".txt already exists. Are you sure you want to reset it?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "WARNING") = MsgBoxResult.No Then
+            Dim path As String = Application.StartupPath + "\data\dungeontracker\" + NewCharaName.Text + ".txt"
+            If File.Exists(path) AndAlso MsgBox(NewCharaName.Text & ".txt already exists. Are you sure you want to reset it?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "WARNING") = MsgBoxResult.No Then
                 Exit Sub
             End If
-            Dim FileCreate As New StreamWriter(Application.StartupPath + "\data\dungeontracker\" + NewCharaName.Text + ".txt", False)
+            Dim FileCreate As New StreamWriter(path, False)
             FileCreate.WriteLine("False")
             FileCreate.WriteLine("False")
             FileCreate.WriteLine("False")
